@@ -540,6 +540,8 @@ Partial Class ModTools
         '
         'ListPrograms
         '
+        Me.ListPrograms.LabelEdit = True
+        Me.ListPrograms.LargeImageList = Me.programImages
         Me.ListPrograms.Location = New System.Drawing.Point(0, 0)
         Me.ListPrograms.Name = "ListPrograms"
         Me.ListPrograms.Size = New System.Drawing.Size(370, 148)

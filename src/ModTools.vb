@@ -11,16 +11,16 @@ Public Class ModTools
 
     ' Program variables
     Dim programCount As Integer
-    Dim programFiles As String
-    Dim programFolder As String
-    Dim programName As String
-    Dim programPath As String
-    Dim filePrograms As String
+    Dim programFiles As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
+    Dim programFolder As String = "\UVH"
+    Dim programName As String = "\Modding Tools"
+    Dim programPath As String = programFiles & programFolder & programName
+    Dim filePrograms As String = "\programs.dat"
     Dim fileProgramsData As Byte()
-    Dim maxPrograms As Integer
-    Dim programIcons As Image()
-    Dim programNames As String()
-    Dim programPaths As String()
+    Dim maxPrograms As Integer = 100
+    Dim programIcons(maxPrograms) As Image
+    Dim programNames(maxPrograms) As String
+    Dim programPaths(maxPrograms) As String
     Dim didSave As Boolean
     Dim sawMessage As Boolean
     Dim lastSelected As Integer
@@ -31,9 +31,9 @@ Public Class ModTools
     Dim tabHeight As Integer
 
     ' Standard variables
-    Dim vbQuote As String
-    Dim fileSettings As String
-    Dim defaultSettings As String
+    Dim vbQuote As String = Chr(34)
+    Dim fileSettings As String = "\settings.txt"
+    Dim defaultSettings As String = "0"
     Dim settings As String
     Dim maxSize As Size
     Dim ar As SortedList
