@@ -118,6 +118,19 @@ Public Class ModToolsTests
     End Sub
 
     <Fact>
+    Public Sub RunOfAProgramThatIsGoneSaysItCouldNotBeFound()
+        Dim copy As String = Application.StartupPath & "\uvh-gone.exe"
+        File.Copy(hmt, copy, True)
+        Using form As UVH.ModTools = Opened(), dialogs As New Dialogs(copy, "OK")
+            Add(form, copy)
+            File.Delete(copy)
+            form.ListPrograms.Items(0).Selected = True
+            form.Button8.PerformClick()
+            Assert.Equal({"The program " & Chr(34) & "uvh-gone" & Chr(34) & " could not be found, or it is not a valid executable program."}, dialogs.Shown)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RunWithSeveralSelectedAsksFirst()
         Using form As UVH.ModTools = Opened()
             Add(form, hmt)
