@@ -14,4 +14,10 @@ until [ -f "$work/logs/nginx.pid" ]; do sleep 0.1; done
 # under XDG_CONFIG_HOME.
 cd "$work"
 MONO_IOMAP=all http_proxy=http://127.0.0.1:8089 UVH_SITES=$work/sites XDG_CONFIG_HOME=$work/config \
-  xvfb-run -a mono "$out/UVH.Tests.exe"
+  xvfb-run -a mono "$out/UVH.Tests.exe" -xml "$work/results.xml" || echo "UVH.Tests.exe exited with $?"
+# The result is read from the report that the runner writes when the run ends: Mono now and then
+# crashes while it shuts down after that (a System.Threading.Timer thread aborted inside a sort).
+result=$(grep -o '<assembly [^>]*>' "$work/results.xml" 2>/dev/null) || { echo "no test report"; exit 1; }
+count() { printf '%s' "$result" | grep -o " $1=\"[0-9]*\"" | tr -dc 0-9; }
+echo "$(count passed) passed, $(( $(count failed) + $(count errors) )) failed"
+[ "$(count failed)" = 0 ] && [ "$(count errors)" = 0 ] && [ "$(count passed)" -gt 0 ]
