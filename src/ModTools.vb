@@ -7,6 +7,7 @@ Imports System.IO
 Public Class ModTools
 
     Public Declare Function ExtractIcon Lib "shell32.dll" Alias "ExtractIconA" (ByVal hInst As Integer, ByVal lpszExeFileName As String, ByVal nIconIndex As Integer) As Integer
+    Public Declare Function DestroyIcon Lib "user32.dll" (ByVal hIcon As IntPtr) As Boolean
 #Region " Variables "
 
     ' Program variables
@@ -90,9 +91,16 @@ Public Class ModTools
                 Button6.Enabled = True
                 ' Reader and writer are two separate streams on the same file. Both allow
                 ' ReadWrite sharing, so the second open does not fail while the first is still
-                ' held.
+                ' held. A map that cannot be opened for writing is left unsigned.
                 Dim br As New BinaryReader(New FileStream(TextBox1.Text, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
-                Dim bw As New BinaryWriter(New FileStream(TextBox1.Text, FileMode.Open, FileAccess.Write, FileShare.ReadWrite))
+                Dim bw As BinaryWriter
+                Try
+                    bw = New BinaryWriter(New FileStream(TextBox1.Text, FileMode.Open, FileAccess.Write, FileShare.ReadWrite))
+                Catch exc As Exception
+                    br.Close()
+                    MsgBox("The map " & vbQuote & TextBox1.Text & vbQuote & " could not be opened for writing, so it was not signed.")
+                    Exit Sub
+                End Try
                 Dim newSig As Integer = &H0
                 br.BaseStream.Seek(&H800, SeekOrigin.Begin)
                 ' The loop bound Length - 4 reads only whole words. A file of &H80A bytes reads
@@ -131,6 +139,7 @@ Public Class ModTools
                         iconIndex = ExtractIcon(pTest.ToInt32, .FileNames(i), 0)
                         pTest = New IntPtr(iconIndex)
                         iconInfo = New Bitmap(Drawing.Icon.FromHandle(pTest).ToBitmap)
+                        DestroyIcon(pTest)
                         programIcons(programCount) = iconInfo
                     Catch exc As Exception
                         programIcons(programCount) = My.Resources.Resources._3908vw
@@ -337,6 +346,7 @@ Public Class ModTools
                 iconIndex = ExtractIcon(pTest.ToInt32, programPaths(i), 0)
                 pTest = New IntPtr(iconIndex)
                 iconInfo = New Bitmap(Drawing.Icon.FromHandle(pTest).ToBitmap)
+                DestroyIcon(pTest)
                 programIcons(programCount) = iconInfo
             Catch exc As Exception
                 programIcons(programCount) = My.Resources.Resources._3908vw
@@ -371,13 +381,13 @@ Public Class ModTools
     ''' This local programCount is the number of list items and hides the field of the same name.
     ''' </summary>
     Private Sub updateProgramInfo()
-        Dim programTotalBits As Integer = 0
+        Dim programTotalBits As Long = 0
         Dim programTotalSize As String = ""
         Dim programCount As Integer = ListPrograms.Items.Count
 
-        ' Find file sizes
+        ' Find file sizes. A program whose file is gone adds nothing.
         For i = 0 To ListPrograms.Items.Count - 1
-            programTotalBits += My.Computer.FileSystem.GetFileInfo(programPaths(i)).Length
+            If My.Computer.FileSystem.FileExists(programPaths(i)) Then programTotalBits += My.Computer.FileSystem.GetFileInfo(programPaths(i)).Length
         Next
 
         ' Sizes use decimal megabytes rounded to one place. For example, 2,500,000 bytes shows as

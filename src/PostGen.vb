@@ -43,6 +43,7 @@ Public Class Postgen
         Dim Result As String
         Dim Reader As WebClient
         Reader = New WebClient()
+        Reader.Encoding = System.Text.Encoding.UTF8
         Result = Reader.DownloadString(Application.StartupPath + "\application\test.txt")
         RichTextBox4.Text = Result
     End Sub
@@ -197,15 +198,16 @@ Public Class Postgen
         Dim Result As String
         Dim Reader As WebClient
         Reader = New WebClient()
-        ' DownloadString accepts a local path and returns the whole file as one string. It has to
-        ' run before the delete below.
+        Reader.Encoding = System.Text.Encoding.UTF8
+        ' DownloadString accepts a local path and returns the whole file as one string, read as the
+        ' UTF-8 that WriteAllText wrote. It has to run before the delete below.
         Result = Reader.DownloadString(Application.StartupPath + "\application\test.txt")
         RichTextBox4.Text = Result
         ProgressBar1.Value = 99
-        ' With AllDialogs the shell may show its own confirmation and progress windows, and the
-        ' file goes to the recycle bin rather than being removed outright. If the file is not
-        ' deleted, the next Generate appends after this post.
-        My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\application\test.txt", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
+        ' With OnlyErrorDialogs the shell asks for no confirmation, and the file goes to the
+        ' recycle bin rather than being removed outright. If the file is not deleted, the next
+        ' Generate appends after this post.
+        My.Computer.FileSystem.DeleteFile(Application.StartupPath + "\application\test.txt", Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, Microsoft.VisualBasic.FileIO.RecycleOption.SendToRecycleBin)
 
         ProgressBar1.Value = 100
         ProgressBar1.Value = 0
@@ -367,6 +369,7 @@ Public Class Postgen
             Dim Result As String
             Dim Reader As WebClient
             Reader = New WebClient()
+            Reader.Encoding = System.Text.Encoding.UTF8
             ' WebClient treats the local path as a file URI and returns the file's whole contents.
             Result = Reader.DownloadString(loadPGFile.FileName)
             RichTextBox4.Text = Result

@@ -11,9 +11,9 @@ bash "$top/stubs/sites.sh" "$work" & sites=$!
 trap 'kill $sites; rm -rf "$work"' EXIT
 until [ -f "$work/logs/nginx.pid" ]; do sleep 0.1; done
 # started.log of the stand-in tools lands in the working folder; Modding Tools keeps its list
-# under XDG_CONFIG_HOME.
+# under XDG_CONFIG_HOME. LC_ALL=C gives Mono a system code page other than UTF-8, as Windows has.
 cd "$work"
-MONO_IOMAP=all http_proxy=http://127.0.0.1:8089 UVH_SITES=$work/sites XDG_CONFIG_HOME=$work/config \
+LC_ALL=C MONO_IOMAP=all http_proxy=http://127.0.0.1:8089 UVH_SITES=$work/sites XDG_CONFIG_HOME=$work/config \
   xvfb-run -a mono "$out/UVH.Tests.exe" -xml "$work/results.xml" || echo "UVH.Tests.exe exited with $?"
 # The result is read from the report that the runner writes when the run ends: Mono now and then
 # crashes while it shuts down after that (a System.Threading.Timer thread aborted inside a sort).

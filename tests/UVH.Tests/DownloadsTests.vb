@@ -20,15 +20,30 @@ Public Class DownloadsTests
             File.WriteAllBytes(Path.Combine(sites, site.Key), bytes)
             File.Delete(Path.Combine(Application.StartupPath, "downloads", site.Value))
         Next
-        Using form As New UVH.Downloads, dialogs As New Dialogs("OK", "OK")
+        Using form As New UVH.Downloads, dialogs As New Dialogs("OK", "OK", "OK", "OK", "OK")
             form.Show()
             form.CheckBox2.Checked = True
             form.CheckBox3.Checked = True
             form.Button1.PerformClick()
             Assert.Equal({"Download complete! Find file in the downloads folder.", "Download complete! Find file in the downloads folder."}, dialogs.Shown)
+            For Each download As KeyValuePair(Of String, Byte()) In contents
+                Assert.Equal(download.Value, File.ReadAllBytes(Path.Combine(Application.StartupPath, "downloads", download.Key)))
+            Next
+
+            ' Downloading again replaces the file that is there.
+            Dim update(499) As Byte
+            random.NextBytes(update)
+            File.WriteAllBytes(Path.Combine(sites, "www.rarlab.com/rar/wrar351.exe"), update)
+            form.CheckBox2.Checked = False
+            form.Button1.PerformClick()
+            Assert.Equal(update, File.ReadAllBytes(Path.Combine(Application.StartupPath, "downloads", "WINrar.exe")))
+
+            ' A file that the site does not have says so.
+            form.CheckBox3.Checked = False
+            form.CheckBox5.Checked = True
+            form.Button1.PerformClick()
+            Assert.Equal(4, dialogs.Shown.Count)
+            Assert.StartsWith("Download failed! ", dialogs.Shown(3))
         End Using
-        For Each download As KeyValuePair(Of String, Byte()) In contents
-            Assert.Equal(download.Value, File.ReadAllBytes(Path.Combine(Application.StartupPath, "downloads", download.Key)))
-        Next
     End Sub
 End Class

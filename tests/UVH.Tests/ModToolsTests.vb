@@ -87,6 +87,19 @@ Public Class ModToolsTests
             Assert.Equal({"Map signature is now: 2"}, dialogs.Shown)
         End Using
         Assert.Equal(2, BitConverter.ToInt32(File.ReadAllBytes(map), &H2D0))
+
+        ' A map that another program holds open for reading only is not signed, and is let go.
+        File.WriteAllBytes(map, bytes)
+        Using other As New FileStream(map, FileMode.Open, FileAccess.Read, FileShare.Read),
+              form As New UVH.ModTools, dialogs As New Dialogs(map, "OK")
+            form.Show()
+            form.TabControl1.SelectedTab = form.TabPage2
+            form.Button5.PerformClick()
+            Assert.Equal({"The map " & Chr(34) & map & Chr(34) & " could not be opened for writing, so it was not signed."}, dialogs.Shown)
+        End Using
+        Using File.Open(map, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+        End Using
+        Assert.Equal(bytes, File.ReadAllBytes(map))
     End Sub
 
     <Fact>
@@ -98,6 +111,15 @@ Public Class ModToolsTests
             Assert.NotNull(form.ListPrograms.Items(0).ImageList.Images(0))
             Assert.Equal(Record(hmt, "hmt"), File.ReadAllText(programsFile, Encoding.UTF8))
             Assert.Equal("1 Programs, 0 MB", form.lblProgramInfo.Text)
+
+            ' Sizes past 2 GB in all still add up.
+            Dim large As String = Path.Combine(Path.GetTempPath(), "uvh-large.exe")
+            Using stream As FileStream = File.Create(large)
+                stream.SetLength(2500000000L)
+            End Using
+            Add(form, large)
+            File.Delete(large)
+            Assert.Equal("2 Programs, 2500 MB", form.lblProgramInfo.Text)
         End Using
     End Sub
 
@@ -118,7 +140,7 @@ Public Class ModToolsTests
     End Sub
 
     <Fact>
-    Public Sub RunOfAProgramThatIsGoneSaysItCouldNotBeFound()
+    Public Sub RunOfAProgramThatIsGoneSaysItCouldNotBeFoundAndTheListStillSavesAndLoads()
         Dim copy As String = Application.StartupPath & "\uvh-gone.exe"
         File.Copy(hmt, copy, True)
         Using form As UVH.ModTools = Opened(), dialogs As New Dialogs(copy, "OK")
@@ -127,6 +149,12 @@ Public Class ModToolsTests
             form.ListPrograms.Items(0).Selected = True
             form.Button8.PerformClick()
             Assert.Equal({"The program " & Chr(34) & "uvh-gone" & Chr(34) & " could not be found, or it is not a valid executable program."}, dialogs.Shown)
+            form.Close()
+        End Using
+        Assert.Equal(Record(copy, "uvh-gone"), File.ReadAllText(programsFile, Encoding.UTF8))
+        Using form As UVH.ModTools = Opened()
+            Assert.Equal({"uvh-gone"}, Names(form))
+            Assert.Equal("1 Programs, 0 MB", form.lblProgramInfo.Text)
         End Using
     End Sub
 

@@ -19,7 +19,7 @@ Public Class PostGenTests
         form.CheckBox1.Checked = True
         form.CheckBox3.Checked = True
         form.RichTextBox3.Text = "[img]pic.png[/img]"
-        form.RichTextBox1.Text = "Tanks everywhere."
+        form.RichTextBox1.Text = "Tanks everywhere, café included."
         Return form
     End Function
 
@@ -40,7 +40,7 @@ Public Class PostGenTests
                 "[color=blue][b]Pictures:[/b][/color]",
                 "[img]pic.png[/img]", "", "",
                 "[color=blue][b]Discription:[/b][/color]",
-                "Tanks everywhere.", "", "", Footer)
+                "Tanks everywhere, café included.", "", "", Footer)
             form.Button1.PerformClick()
             Assert.Equal(post, form.RichTextBox4.Text)
             Assert.Equal("[map] Blood Gulch Tanks by, Ann", form.TextBox5.Text)
@@ -80,17 +80,17 @@ Public Class PostGenTests
             "[color=blue][b]Pictures:[/b][/color]",
             "[img]pic.png[/img]", "", "",
             "[color=blue][b]Discription:[/b][/color]",
-            "Tanks everywhere.", "", "", Footer), File.ReadAllText(saved))
+            "Tanks everywhere, café included.", "", "", Footer), File.ReadAllText(saved))
     End Sub
 
     <Fact>
     Public Sub LoadTextShowsTheChosenFileInFinished()
         Dim loaded As String = Path.Combine(Path.GetTempPath(), "uvh-loaded.pgt")
-        File.WriteAllText(loaded, "[b]Saved post[/b]" & vbLf & "second line")
+        File.WriteAllText(loaded, "[b]Saved post[/b]" & vbLf & "second line, café")
         Using form As New UVH.Postgen, dialogs As New Dialogs(loaded)
             form.Show()
             form.Button5.PerformClick()
-            Assert.Equal("[b]Saved post[/b]" & vbLf & "second line", form.RichTextBox4.Text)
+            Assert.Equal("[b]Saved post[/b]" & vbLf & "second line, café", form.RichTextBox4.Text)
         End Using
     End Sub
 
