@@ -164,15 +164,15 @@ Public Class ModTools
         launchProgram()
     End Sub
 
-    Private Sub ListView1_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles ListPrograms.ItemCheck
+    Private Sub ListPrograms_ItemCheck(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemCheckEventArgs) Handles ListPrograms.ItemCheck
 
     End Sub
 
-    Private Sub ListView1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListPrograms.MouseDoubleClick
+    Private Sub ListPrograms_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListPrograms.MouseDoubleClick
         ListPrograms.SelectedItems.Clear()
     End Sub
 
-    Private Sub ListView1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListPrograms.SelectedIndexChanged
+    Private Sub ListPrograms_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListPrograms.SelectedIndexChanged
 
     End Sub
 
@@ -424,7 +424,7 @@ Public Class ModTools
     ''' Order matters: folders and the default settings file must exist before the programs and
     ''' settings are read, and updateProgramInfo needs the loaded paths.
     ''' </summary>
-    Private Sub formMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ModTools_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         testDirectories()
         If My.Computer.FileSystem.FileExists(programPath & filePrograms) Then
             loadPrograms()
@@ -434,12 +434,12 @@ Public Class ModTools
         updateProgramInfo()
     End Sub
 
-    Private Sub formMain_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ModTools_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs)
         If Me.Width < maxSize.Width Then Me.Width = maxSize.Width
         If Me.Height < maxSize.Height Then Me.Height = maxSize.Height
     End Sub
 
-    Private Sub formMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub ModTools_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' The form closes whatever the outcome. The user may retry the save until it succeeds or
         ' they answer No.
         savePrograms()
