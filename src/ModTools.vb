@@ -128,7 +128,7 @@ Public Class ModTools
             .Filter = "windows executeable program (*.exe)|*.exe"
             If .ShowDialog = Windows.Forms.DialogResult.OK Then
                 Dim i As Integer
-                Dim iconIndex As Integer
+                Dim iconHandle As Integer
                 Dim iconInfo As Bitmap
                 For i = 0 To .FileNames.Length - 1
                     Try
@@ -136,8 +136,8 @@ Public Class ModTools
                         pTest = Handle
                         ' Takes the first icon in the file. Any failure here falls back to the
                         ' bundled resource image, so every entry gets an image.
-                        iconIndex = ExtractIcon(pTest.ToInt32, .FileNames(i), 0)
-                        pTest = New IntPtr(iconIndex)
+                        iconHandle = ExtractIcon(pTest.ToInt32, .FileNames(i), 0)
+                        pTest = New IntPtr(iconHandle)
                         iconInfo = New Bitmap(Drawing.Icon.FromHandle(pTest).ToBitmap)
                         DestroyIcon(pTest)
                         programIcons(programCount) = iconInfo
@@ -335,7 +335,7 @@ Public Class ModTools
             If programByte = CByte("&H0D") Then program_Part_Index = 1
         Next
         Dim i As Integer
-        Dim iconIndex As Integer
+        Dim iconHandle As Integer
         Dim iconInfo As Bitmap
         ' programIndex counts separators only, so a final record with no trailing &HB3 is not
         ' shown.
@@ -343,8 +343,8 @@ Public Class ModTools
             Try
                 Dim pTest As IntPtr
                 pTest = Handle
-                iconIndex = ExtractIcon(pTest.ToInt32, programPaths(i), 0)
-                pTest = New IntPtr(iconIndex)
+                iconHandle = ExtractIcon(pTest.ToInt32, programPaths(i), 0)
+                pTest = New IntPtr(iconHandle)
                 iconInfo = New Bitmap(Drawing.Icon.FromHandle(pTest).ToBitmap)
                 DestroyIcon(pTest)
                 programIcons(programCount) = iconInfo
@@ -381,18 +381,18 @@ Public Class ModTools
     ''' This local programCount is the number of list items and hides the field of the same name.
     ''' </summary>
     Private Sub updateProgramInfo()
-        Dim programTotalBits As Long = 0
+        Dim programTotalBytes As Long = 0
         Dim programTotalSize As String = ""
         Dim programCount As Integer = ListPrograms.Items.Count
 
         ' Find file sizes. A program whose file is gone adds nothing.
         For i = 0 To ListPrograms.Items.Count - 1
-            If My.Computer.FileSystem.FileExists(programPaths(i)) Then programTotalBits += My.Computer.FileSystem.GetFileInfo(programPaths(i)).Length
+            If My.Computer.FileSystem.FileExists(programPaths(i)) Then programTotalBytes += My.Computer.FileSystem.GetFileInfo(programPaths(i)).Length
         Next
 
         ' Sizes use decimal megabytes rounded to one place. For example, 2,500,000 bytes shows as
         ' "2.5 MB".
-        programTotalSize = Math.Round((programTotalBits / 1000000), 1) & " MB"
+        programTotalSize = Math.Round((programTotalBytes / 1000000), 1) & " MB"
 
         lblProgramInfo.Text = programCount & " Programs, " & programTotalSize
 
