@@ -191,7 +191,7 @@ Public Class ModTools
                     Try
                         ' The path is wrapped in quotes so that paths containing spaces are passed
                         ' to Shell as one argument.
-                        Shell(Chr(34) & programPaths(ListPrograms.SelectedItems.Item(0).Index) & Chr(34), AppWinStyle.NormalFocus)
+                        Shell(vbQuote & programPaths(ListPrograms.SelectedItems.Item(0).Index) & vbQuote, AppWinStyle.NormalFocus)
                     Catch es As Exception
                         MsgBox("The program " & vbQuote & programNames(ListPrograms.SelectedItems.Item(0).Index) & vbQuote & " could not be found, or it is not a valid executable program.")
                     End Try
@@ -204,7 +204,7 @@ Public Class ModTools
                     For i = 0 To ListPrograms.SelectedItems.Count - 1
                         If programPaths(ListPrograms.SelectedItems.Item(i).Index) <> "" Then
                             Try
-                                Shell(Chr(34) & programPaths(ListPrograms.SelectedItems.Item(i).Index) & Chr(34), AppWinStyle.NormalFocus)
+                                Shell(vbQuote & programPaths(ListPrograms.SelectedItems.Item(i).Index) & vbQuote, AppWinStyle.NormalFocus)
                             Catch err As Exception
                                 MsgBox("The program " & vbQuote & programNames(ListPrograms.SelectedItems.Item(i).Index) & vbQuote & " could not be found, or it is not a valid executable program.")
                             End Try
@@ -226,7 +226,7 @@ Public Class ModTools
                 ' Each record is the path, CR, the name, LF, then Chr(179) as the record
                 ' separator. loadPrograms splits on exactly these characters. Writing stops at the
                 ' first entry with no name.
-                filePackage &= programPaths(i) & Chr("&H0D") & programNames(i) & Chr("&H0A") & Chr(179)
+                filePackage &= programPaths(i) & vbCr & programNames(i) & vbLf & Chr(179)
             Else
                 Exit For
             End If
@@ -331,8 +331,8 @@ Public Class ModTools
             ' inside a path or name, and any other byte is dropped.
             If (program_Part_Index = 0) And (programByte >= 32) And (programByte <= 126) Then programPaths(programIndex) &= Chr(programByte)
             If (program_Part_Index = 1) And (programByte >= 32) And (programByte <= 126) Then programNames(programIndex) &= Chr(programByte)
-            If programByte = CByte("&H0A") Then program_Part_Index = 0
-            If programByte = CByte("&H0D") Then program_Part_Index = 1
+            If programByte = &HA Then program_Part_Index = 0
+            If programByte = &HD Then program_Part_Index = 1
         Next
         Dim i As Integer
         Dim iconHandle As Integer
